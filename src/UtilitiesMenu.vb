@@ -34,10 +34,8 @@ Public Class UtilitiesMenu
     Private Sub lblQuickStartManual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblQuickStartManual.Click
         Dim usrManual As String
         usrManual = Application.StartupPath
-        ' Replace swaps every "Main" in the path, not only the last folder: "C:\Toolbox\Main"
-        ' becomes "C:\Toolbox\Utilities", but "C:\MainTools\Main" becomes
-        ' "C:\UtilitiesTools\Utilities".
-        usrManual = Replace(usrManual, "Main", "Utilities")
+        ' Only the last folder "Main" is swapped: "C:\MainTools\Main" becomes "C:\MainTools\Utilities".
+        If System.IO.Path.GetFileName(usrManual) = "Main" Then usrManual = usrManual.Remove(usrManual.Length - 4) & "Utilities"
 
         Process.Start(usrManual & "\OM-1618_TOOLBOX Quick Start Guide.pdf")
     End Sub
@@ -85,7 +83,7 @@ Public Class UtilitiesMenu
         usrManual = Application.StartupPath
         ' This uses the same folder rule as the quick start guide, so DTC_Lookup.exe must sit in
         ' the Utilities folder.
-        usrManual = Replace(usrManual, "Main", "Utilities")
+        If System.IO.Path.GetFileName(usrManual) = "Main" Then usrManual = usrManual.Remove(usrManual.Length - 4) & "Utilities"
         Call Shell(usrManual & "\DTC_Lookup.exe", vbNormalFocus)
     End Sub
 End Class

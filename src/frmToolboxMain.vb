@@ -39,8 +39,8 @@ Public Class frmToolboxMain
         Button_ECUProg.BackColor = Color.FromArgb(0, 107, 182)
         Button_EBS.BackColor = Color.FromArgb(0, 107, 182)
         tbExit.BackColor = Color.FromArgb(0, 107, 182)
-        ' Chr$(32) is a space, so " 12.0" is added to the designer title.
-        Me.Text = Me.Text & Chr$(32) & 12 & "." & 0
+        ' Chr(32) is a space, so " 12.0" is added to the designer title.
+        Me.Text = Me.Text & Chr(32) & 12 & "." & 0
 
         ' Asks to own the named mutex at once. createdNew is True only when this process created
         ' it, and only then does this thread hold it.
@@ -96,6 +96,8 @@ Public Class frmToolboxMain
             ' Invalidation runs on a pool thread, so the UI is not blocked. The context is
             ' restored to 12 only after the invalidation has finished.
             System.Threading.ThreadPool.QueueUserWorkItem(AddressOf InvalidateToolbox11License)
+        Else
+            Nexiq.Registration.Gui.RegistrationWizard.Initialize(Nexiq.Toolbox.Updates.SoftwareIdentifier.Toolbox12, 12, 0)
         End If
 
     End Sub
@@ -225,12 +227,12 @@ Public Class frmToolboxMain
             'strip the leading string "file:\" from the directory name
             If InStr(sIncomingDataDir, "file:\") <> 0 Then
                 ' This drops the six characters of "file:\". For example, "file:\C:\Tools\Main"
-                ' becomes "C:\Tools\Main", and the Replace below turns it into "C:\Tools\AMProg".
+                ' becomes "C:\Tools\Main", and the rule below turns it into "C:\Tools\AMProg".
                 sIncomingDataDir = Mid(sIncomingDataDir, 7)
             End If
 
             'replace part of current directory name with new directory name to call AMProg from new name
-            sIncomingDataDir = Replace(sIncomingDataDir, "\Main", "\AMProg")
+            If System.IO.Path.GetFileName(sIncomingDataDir) = "Main" Then sIncomingDataDir = sIncomingDataDir.Remove(sIncomingDataDir.Length - 4) & "AMProg"
 
             'Show user which file must be downloaded
             MsgBox("Please browse to the file that needs to be downloaded in the next screen.")
@@ -254,7 +256,7 @@ Public Class frmToolboxMain
             If InStr(LCase(OpenFile.FileName), ".e4") > 0 Then
                 'selected file for download is valid for e4
                 Process.Start(sIncomingDataDir & "\MW_AMProg.exe",
-                              OpenFile.FileName & ";" & sChallenge_Code)
+                              Chr(34) & OpenFile.FileName & ";" & sChallenge_Code & Chr(34))
 
 
             ElseIf InStr(LCase(OpenFile.FileName), ".e8") > 0 Then
