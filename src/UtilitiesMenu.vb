@@ -15,13 +15,13 @@ Public Class UtilitiesMenu
 
         ' Load runs after InitializeComponent, so this RGB 0,107,182 overrides the SteelBlue set
         ' in the designer. Change the colour here, not there.
-        lblQuickStartManual.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(107, Byte), CType(182, Byte))
-        lblAdapterSelection.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(107, Byte), CType(182, Byte))
-        lblJ1939BusMonitor.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(107, Byte), CType(182, Byte))
-        lblSWUpdates.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(107, Byte), CType(182, Byte))
-        lblRevHistory.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(107, Byte), CType(182, Byte))
-        lblRegInfo.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(107, Byte), CType(182, Byte))
-        lblLookup.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(107, Byte), CType(182, Byte))
+        lblQuickStartManual.BackColor = System.Drawing.Color.FromArgb(0, 107, 182)
+        lblAdapterSelection.BackColor = System.Drawing.Color.FromArgb(0, 107, 182)
+        lblJ1939BusMonitor.BackColor = System.Drawing.Color.FromArgb(0, 107, 182)
+        lblSWUpdates.BackColor = System.Drawing.Color.FromArgb(0, 107, 182)
+        lblRevHistory.BackColor = System.Drawing.Color.FromArgb(0, 107, 182)
+        lblRegInfo.BackColor = System.Drawing.Color.FromArgb(0, 107, 182)
+        lblLookup.BackColor = System.Drawing.Color.FromArgb(0, 107, 182)
 
     End Sub
 
