@@ -58,8 +58,6 @@ Public Class UtilitiesMenu
     End Sub
 
     Private Sub lblRevHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblRevHistory.Click
-        Dim strUrl As String
-
         Dim strpath = ""
         Dim strInstdir As String
         Dim strSubdir As String
@@ -69,8 +67,7 @@ Public Class UtilitiesMenu
         ' With StartupPath "C:\Toolbox\Main" this gives "C:\Toolbox\Main\RevisionHistory.html".
         ' Process.Start opens it in the program registered for .html.
         strpath = strInstdir + "\" + strSubdir + ".html"
-        strUrl = strpath
-        Process.Start(strUrl)
+        Process.Start(strpath)
 
     End Sub
 
