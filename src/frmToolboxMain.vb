@@ -208,8 +208,8 @@ Public Class frmToolboxMain
     End Sub
 
     Private Sub Button_ECUProg_Click(sender As Object, e As EventArgs) Handles Button_ECUProg.Click
-        '' Prepare strings to contain directory and file names
-        Dim sIncomingDataDir, sIncomingDataFile As String
+        '' Prepare a string to contain the directory name
+        Dim sIncomingDataDir As String
 
         ' This stops the message boxes and the file dialog from being hidden behind the form.
         Me.TopMost = False
